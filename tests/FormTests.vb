@@ -149,7 +149,7 @@ Public Class FormTests
         f.Close()
         Using program = Process.Start("mono", """" & GetType(frmSvcConfig).Assembly.Location & """")
             Try
-                Process.Start("xdotool", $"search --sync --name ""{f.Text}"" sleep 1 mousemove --window %1 {x} {y} click 1").WaitForExit()
+                Process.Start("xdotool", $"search --sync --name ""{f.Text}"" sleep 2 mousemove --window %1 {x} {y} click 1").WaitForExit()
                 Assert.True(program.WaitForExit(15000))
             Finally
                 If Not program.HasExited Then program.Kill()
